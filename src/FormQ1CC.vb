@@ -638,10 +638,11 @@ Public Class FormQ1CC
 
     'REPORTS BUTTON; CLOSES AND BRINGS UP FORM 5
     Private Sub ButtonREPORT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonREPORT.Click
-        ' This closes the quiz and shows Form5. The lines after it put i, the progress bars and
-        ' control visibility back to their start-of-quiz state.
-        Me.Close()
+        ' This shows Form5 and then closes the quiz: Form5_Load reads NumbeorCorrAns, which is lost
+        ' once the quiz is closed. The lines after it put i, the progress bars and control
+        ' visibility back to their start-of-quiz state.
         Form5.Visible = True 'OPENS FORM5
+        Me.Close()
         ' i goes back to 0 so a later run starts at row 0. The end test and every cc(i, ...) read
         ' depend on this.
         i = 0 'INITIALIZE i SO IF PERSON TAKES QUIZ AGAIN IND='0'
