@@ -102,9 +102,6 @@ Public Class Form5
         'Draw the screenshot and print it
         With e.Graphics
             .DrawImage(bmpScreenshot, 0, 0)
-            ' The bitmap is disposed after one page, so every print needs a new GrabScreen first.
-            bmpScreenshot.Dispose()
-            .Dispose()
             e.HasMorePages = False
         End With
     End Sub

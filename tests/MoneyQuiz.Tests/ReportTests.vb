@@ -1,3 +1,4 @@
+Imports System.IO
 Imports Xunit
 
 Public Class ReportTests
@@ -31,5 +32,21 @@ Public Class ReportTests
 
         Assert.True(Forms.Form1.Visible)
         Assert.True(report.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheReportToThePrinter()
+        Dim folder = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(folder)
+        Dim before = Directory.GetFiles(folder, "*.pdf").Length
+        Dim report = ReportOfFourRight()
+
+        Answering(Sub() report.ButtonPrint.PerformClick())
+
+        Dim waited = Stopwatch.StartNew()
+        Do While Directory.GetFiles(folder, "*.pdf").Length = before AndAlso waited.Elapsed.TotalSeconds < 60
+            Threading.Thread.Sleep(500)
+        Loop
+        Assert.True(Directory.GetFiles(folder, "*.pdf").Length > before, "no new PDF in " & folder)
     End Sub
 End Class
