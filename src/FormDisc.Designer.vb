@@ -35,6 +35,8 @@ Partial Class FormDisc
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(552, 312)
         Me.TextBox1.TabIndex = 0
+        Me.TextBox1.Text = "Disclaimer" & vbCrLf & vbCrLf & "The quizzes in this program are for learning only. They give no financial advice. " & _
+            "Talk to a qualified adviser before you make decisions about credit cards, mortgages, retirement or mutual funds."
         '
         'Button1
         '

@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports Xunit
 
 Public Class MainScreenTests
@@ -14,5 +15,30 @@ Public Class MainScreenTests
         Assert.StartsWith(question, form.LabelQ1.Text)
         Assert.Equal("Ann Lee", form.Label28.Text)
         Assert.False(Forms.Form1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub DisclaimerShowsItsTextAndOkClosesIt()
+        Reset()
+        Forms.Form1.ButtonDisc.PerformClick()
+        Dim disclaimer = Forms.FormDisc
+
+        Assert.True(disclaimer.Visible)
+        Assert.Contains("no financial advice", disclaimer.TextBox1.Text)
+        disclaimer.Button1.PerformClick()
+        Assert.True(disclaimer.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsOneLinkOverTheWholeTextToTheSite()
+        Reset()
+        Forms.Form1.ButtonLink.PerformClick()
+        Dim about = Forms.FormLink
+
+        Assert.True(about.Visible)
+        Dim link = Assert.Single(about.liblink.Links.Cast(Of LinkLabel.Link)())
+        Assert.Equal(0, link.Start)
+        Assert.Equal(about.liblink.Text.Length, link.Length)
+        Assert.Equal("http://www.finance-trainer.example", link.LinkData)
     End Sub
 End Class
