@@ -636,7 +636,7 @@ Public Class FormQ1CC
         End If
     End Sub
 
-    'REPORTS BUTTON; CLOSES AND BRINGS UP FORM 5
+    'REPORTS BUTTON; BRINGS UP FORM 5 AND CLOSES
     Private Sub ButtonREPORT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonREPORT.Click
         ' This shows Form5 and then closes the quiz: Form5_Load reads NumbeorCorrAns, which is lost
         ' once the quiz is closed. The lines after it put i, the progress bars and control
