@@ -12,9 +12,9 @@ Public Class Form5
     Public Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With Me
             ' Only the location changes, centred on the form's own screen: a 1920-pixel screen and
-            ' a 588-pixel form give x = 960 - 294 = 666.
-            .SetBounds(CInt(Screen.GetBounds(Me).Width / 2 - _
-           (Me.Width / 2)), CInt(Screen.GetBounds(Me).Height / 2 - _
+            ' a 588-pixel form give x = left + 960 - 294 = left + 666, left being the screen's own.
+            .SetBounds(CInt(Screen.GetBounds(Me).X + Screen.GetBounds(Me).Width / 2 - _
+           (Me.Width / 2)), CInt(Screen.GetBounds(Me).Y + Screen.GetBounds(Me).Height / 2 - _
            (Me.Height / 2)), Me.Width, Me.Height, BoundsSpecified.Location)
         End With
         Dim percentage As Integer

@@ -9,8 +9,8 @@ Public Class FormDisc
     ''' </summary>
     Private Sub FormDisc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With Me
-            .SetBounds(CInt(Screen.GetBounds(Me).Width / 2 - _
-           (Me.Width / 2)), CInt(Screen.GetBounds(Me).Height / 2 - _
+            .SetBounds(CInt(Screen.GetBounds(Me).X + Screen.GetBounds(Me).Width / 2 - _
+           (Me.Width / 2)), CInt(Screen.GetBounds(Me).Y + Screen.GetBounds(Me).Height / 2 - _
            (Me.Height / 2)), Me.Width, Me.Height, BoundsSpecified.Location)
         End With
     End Sub

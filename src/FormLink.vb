@@ -7,8 +7,8 @@ Public Class FormLink
 
         ' Centres the window on the screen that holds it.
         With Me
-            .SetBounds(CInt(Screen.GetBounds(Me).Width / 2 - _
-           (Me.Width / 2)), CInt(Screen.GetBounds(Me).Height / 2 - _
+            .SetBounds(CInt(Screen.GetBounds(Me).X + Screen.GetBounds(Me).Width / 2 - _
+           (Me.Width / 2)), CInt(Screen.GetBounds(Me).Y + Screen.GetBounds(Me).Height / 2 - _
            (Me.Height / 2)), Me.Width, Me.Height, BoundsSpecified.Location)
         End With
 

@@ -534,8 +534,9 @@ Public Class FormQ1CC
 
         ' This centres the form on the display that holds it. Only X and Y are applied because of
         ' BoundsSpecified.Location. For example, a 1920 by 1080 display and an 832 by 532 form
-        ' give X = 960 - 416 = 544 and Y = 540 - 266 = 274.
-        SetBounds(Screen.GetBounds(Me).Width / 2 - Width / 2, Screen.GetBounds(Me).Height / 2 - Height / 2, Width, Height, BoundsSpecified.Location)
+        ' give X = left + 960 - 416 = left + 544 and Y = top + 540 - 266 = top + 274, where left
+        ' and top are the display's origin.
+        SetBounds(Screen.GetBounds(Me).X + Screen.GetBounds(Me).Width / 2 - Width / 2, Screen.GetBounds(Me).Y + Screen.GetBounds(Me).Height / 2 - Height / 2, Width, Height, BoundsSpecified.Location)
 
         ' The main screen's text must match one of these strings exactly, so rewording it there
         ' means changing it here too. The four texts differ, so at most one assignment applies. If
