@@ -84,6 +84,8 @@ Public Class Form5
         Dim gfxScreenshot As Graphics, gfxBmp As Graphics
 
         gfxScreenshot = Me.CreateGraphics
+        ' The capture of an earlier click, printed or cancelled, is no longer needed.
+        If bmpScreenshot IsNot Nothing Then bmpScreenshot.Dispose()
         bmpScreenshot = New Bitmap(Me.Size.Width, Me.Size.Height, gfxScreenshot)
         gfxBmp = Graphics.FromImage(bmpScreenshot)
 
@@ -96,6 +98,8 @@ Public Class Form5
         ' Both device contexts must be released before either Graphics object is used again.
         gfxScreenshot.ReleaseHdc(ptHdcSrc)
         gfxBmp.ReleaseHdc(ptHdcDest)
+        gfxBmp.Dispose()
+        gfxScreenshot.Dispose()
     End Sub
 
     Private Sub MyPrintDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles MyPrintDocument.PrintPage
