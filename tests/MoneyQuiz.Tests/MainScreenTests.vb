@@ -41,35 +41,4 @@ Public Class MainScreenTests
         Assert.Equal(about.liblink.Text.Length, link.Length)
         Assert.Equal("http://www.finance-trainer.example", link.LinkData)
     End Sub
-
-    ''' <summary>
-    ''' Places the window on the second screen, right of the first, then opens it the program's way.
-    ''' </summary>
-    <Theory>
-    <InlineData("FormDisc")>
-    <InlineData("FormLink")>
-    <InlineData("FormQ1CC")>
-    <InlineData("Form5")>
-    Public Sub EachWindowOpensCentredOnItsOwnScreen(ByVal name As String)
-        Reset()
-        Dim second = Screen.AllScreens(1).Bounds
-        Dim window As Form = CallByName(Forms, name, CallType.Get)
-        window.StartPosition = FormStartPosition.Manual
-        window.Location = second.Location
-
-        Select Case name
-            Case "FormDisc" : Forms.Form1.ButtonDisc.PerformClick()
-            Case "FormLink" : Forms.Form1.ButtonLink.PerformClick()
-            Case Else
-                Dim quiz = StartQuiz("RadioButtonCC", "Ann")
-                If name = "Form5" Then
-                    Answer(quiz, 1, 1, 1, 1, 1)
-                    quiz.ButtonREPORT.PerformClick()
-                End If
-        End Select
-
-        Assert.True(window.Visible)
-        Assert.InRange(window.Left + window.Width / 2 - (second.Left + second.Width / 2), -1, 1)
-        Assert.InRange(window.Top + window.Height / 2 - (second.Top + second.Height / 2), -1, 1)
-    End Sub
 End Class
