@@ -42,11 +42,11 @@ Public Class Form5
 
 
         ' The 5 must match the question count printed below: 3 correct gives 3 / 5 * 100 = 60.
-        percentage = FormQ1CC.NumbeorCorrAns / 5 * 100
+        percentage = FormQ1CC.NumberOfCorrectAnswers / 5 * 100
 
 
         ' Now() stamps the time this form loads, not when the test ended.
-        Me.TextBox1.Text = "User's name:     " & Form1.TextBoxName.Text & vbNewLine & Now() & vbNewLine & vbNewLine & "Test:      " & testname & vbNewLine & vbNewLine & "Number of questions:    5" & vbNewLine & "Number of correct answers:    " & FormQ1CC.NumbeorCorrAns & vbNewLine & "Percentage of correct answers:   " & percentage & "%"
+        Me.TextBox1.Text = "User's name:     " & Form1.TextBoxName.Text & vbNewLine & Now() & vbNewLine & vbNewLine & "Test:      " & testname & vbNewLine & vbNewLine & "Number of questions:    5" & vbNewLine & "Number of correct answers:    " & FormQ1CC.NumberOfCorrectAnswers & vbNewLine & "Percentage of correct answers:   " & percentage & "%"
 
         Me.TextBox1.Refresh()
 

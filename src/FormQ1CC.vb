@@ -30,7 +30,7 @@ Public Class FormQ1CC
     ''' <summary>
     ''' This is the number of correct answers from the last grading pass, from 0 to 5.
     ''' </summary>
-    Public NumbeorCorrAns As Integer = 0
+    Public NumberOfCorrectAnswers As Integer = 0
     ''' <summary>
     ''' counter is the number of seconds counted by Timer1, from 0 to 180.
     ''' </summary>
@@ -114,34 +114,34 @@ Public Class FormQ1CC
                 Label11.Text = cc(3, 7)
                 Label15.Text = cc(4, 7)
                 'INITIALIZE THE VARIABLE THAT COUNTS THE NUMBER OF CORRECT ANSWERS
-                NumbeorCorrAns = 0
+                NumberOfCorrectAnswers = 0
 
                 'COMPARE CORRECT ANSWER COLUMN WITH USER'S ANSWER COLUMN AND DETERMINE WHETHER
                 'ANSWER IS CORRECT OR WRONG; SET LABELS EQUAL TO CORRECT OR WRONG
                 If cc(0, 7) = cc(0, 6) Then
                     Label24.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label24.Text = "Wrong"
                 End If
                 If cc(1, 7) = cc(1, 6) Then
                     Label23.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label23.Text = "Wrong"
                 End If
                 If cc(2, 7) = cc(2, 6) Then
                     Label22.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label22.Text = "Wrong"
                 End If
                 If cc(3, 7) = cc(3, 6) Then
                     Label21.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label21.Text = "Wrong"
                 End If
 
                 If cc(4, 7) = cc(4, 6) Then
                     Label20.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label20.Text = "Wrong"
                 End If
             Else
@@ -211,34 +211,34 @@ Public Class FormQ1CC
                 Label11.Text = cc(3, 7)
                 Label15.Text = cc(4, 7)
                 'INITIALIZE THE VARIABLE THAT COUNTS THE NUMBER OF CORRECT ANSWERS
-                NumbeorCorrAns = 0
+                NumberOfCorrectAnswers = 0
 
                 'COMPARE CORRECT ANSWER COLUMN WITH USER'S ANSWER COLUMN AND DETERMINE WHETHER
                 'ANSWER IS CORRECT OR WRONG; SET LABELS EQUAL TO CORRECT OR WRONG
                 If cc(0, 7) = cc(0, 6) Then
                     Label24.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label24.Text = "Wrong"
                 End If
                 If cc(1, 7) = cc(1, 6) Then
                     Label23.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label23.Text = "Wrong"
                 End If
                 If cc(2, 7) = cc(2, 6) Then
                     Label22.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label22.Text = "Wrong"
                 End If
                 If cc(3, 7) = cc(3, 6) Then
                     Label21.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label21.Text = "Wrong"
                 End If
 
                 If cc(4, 7) = cc(4, 6) Then
                     Label20.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label20.Text = "Wrong"
                 End If
             Else : LabelQ1.Text = cc(i, j) 'MOVES ONTO NEXT QUESTION
@@ -303,34 +303,34 @@ Public Class FormQ1CC
                 Label11.Text = cc(3, 7)
                 Label15.Text = cc(4, 7)
                 'INITIALIZE THE VARIABLE THAT COUNTS THE NUMBER OF CORRECT ANSWERS
-                NumbeorCorrAns = 0
+                NumberOfCorrectAnswers = 0
 
                 'COMPARE CORRECT ANSWER COLUMN WITH USER'S ANSWER COLUMN AND DETERMINE WHETHER
                 'ANSWER IS CORRECT OR WRONG; SET LABELS EQUAL TO CORRECT OR WRONG
                 If cc(0, 7) = cc(0, 6) Then
                     Label24.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label24.Text = "Wrong"
                 End If
                 If cc(1, 7) = cc(1, 6) Then
                     Label23.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label23.Text = "Wrong"
                 End If
                 If cc(2, 7) = cc(2, 6) Then
                     Label22.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label22.Text = "Wrong"
                 End If
                 If cc(3, 7) = cc(3, 6) Then
                     Label21.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label21.Text = "Wrong"
                 End If
 
                 If cc(4, 7) = cc(4, 6) Then
                     Label20.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label20.Text = "Wrong"
                 End If
             Else : LabelQ1.Text = cc(i, j) 'MOVES ONTO NEXT QUESTION
@@ -394,34 +394,34 @@ Public Class FormQ1CC
                 Label11.Text = cc(3, 7)
                 Label15.Text = cc(4, 7)
                 'INITIALIZE THE VARIABLE THAT COUNTS THE NUMBER OF CORRECT ANSWERS
-                NumbeorCorrAns = 0
+                NumberOfCorrectAnswers = 0
 
                 'COMPARE CORRECT ANSWER COLUMN WITH USER'S ANSWER COLUMN AND DETERMINE WHETHER
                 'ANSWER IS CORRECT OR WRONG; SET LABELS EQUAL TO CORRECT OR WRONG
                 If cc(0, 7) = cc(0, 6) Then
                     Label24.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label24.Text = "Wrong"
                 End If
                 If cc(1, 7) = cc(1, 6) Then
                     Label23.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label23.Text = "Wrong"
                 End If
                 If cc(2, 7) = cc(2, 6) Then
                     Label22.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label22.Text = "Wrong"
                 End If
                 If cc(3, 7) = cc(3, 6) Then
                     Label21.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label21.Text = "Wrong"
                 End If
 
                 If cc(4, 7) = cc(4, 6) Then
                     Label20.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label20.Text = "Wrong"
                 End If
             Else : LabelQ1.Text = cc(i, j) 'MOVES ONTO NEXT QUESTION
@@ -485,34 +485,34 @@ Public Class FormQ1CC
                 Label11.Text = cc(3, 7)
                 Label15.Text = cc(4, 7)
                 'INITIALIZE THE VARIABLE THAT COUNTS THE NUMBER OF CORRECT ANSWERS
-                NumbeorCorrAns = 0
+                NumberOfCorrectAnswers = 0
 
                 'COMPARE CORRECT ANSWER COLUMN WITH USER'S ANSWER COLUMN AND DETERMINE WHETHER
                 'ANSWER IS CORRECT OR WRONG; SET LABELS EQUAL TO CORRECT OR WRONG
                 If cc(0, 7) = cc(0, 6) Then
                     Label24.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label24.Text = "Wrong"
                 End If
                 If cc(1, 7) = cc(1, 6) Then
                     Label23.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label23.Text = "Wrong"
                 End If
                 If cc(2, 7) = cc(2, 6) Then
                     Label22.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label22.Text = "Wrong"
                 End If
                 If cc(3, 7) = cc(3, 6) Then
                     Label21.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label21.Text = "Wrong"
                 End If
 
                 If cc(4, 7) = cc(4, 6) Then
                     Label20.Text = "Correct"
-                    NumbeorCorrAns += 1
+                    NumberOfCorrectAnswers += 1
                 Else : Label20.Text = "Wrong"
                 End If
             Else : LabelQ1.Text = cc(i, j) 'MOVES ONTO NEXT QUESTION
@@ -639,8 +639,8 @@ Public Class FormQ1CC
 
     'REPORTS BUTTON; BRINGS UP FORM 5 AND CLOSES
     Private Sub ButtonREPORT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonREPORT.Click
-        ' This shows Form5 and then closes the quiz: Form5_Load reads NumbeorCorrAns, which is lost
-        ' once the quiz is closed. The lines after it put i, the progress bars and control
+        ' This shows Form5 and then closes the quiz: Form5_Load reads NumberOfCorrectAnswers, which
+        ' is lost once the quiz is closed. The lines after it put i, the progress bars and control
         ' visibility back to their start-of-quiz state.
         Form5.Visible = True 'OPENS FORM5
         Me.Close()
@@ -696,7 +696,7 @@ Public Class FormQ1CC
         Label11.Text = cc(3, 7)
         Label15.Text = cc(4, 7)
         'INITIALIZE THE VARIABLE THAT COUNTS THE NUMBER OF CORRECT ANSWERS
-        NumbeorCorrAns = 0
+        NumberOfCorrectAnswers = 0
     End Sub
 
 End Class

@@ -17,7 +17,7 @@ Public Class QuizTests
                       "pay $500 to card A and $500 to card B", "10", "all of the above"},
                      {quiz.Label8.Text, quiz.Label10.Text, quiz.Label13.Text, quiz.Label11.Text, quiz.Label15.Text})
         Assert.Equal("combine several debts into one payment", quiz.Label9.Text)
-        Assert.Equal(2, quiz.NumbeorCorrAns)
+        Assert.Equal(2, quiz.NumberOfCorrectAnswers)
     End Sub
 
     <Fact>
