@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 
 

@@ -1,5 +1,3 @@
-Imports System.Net.Mail
-
 Public Class FormLink
 
     Private Sub FormLink_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
