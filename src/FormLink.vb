@@ -23,7 +23,6 @@ Public Class FormLink
     ''' link exists.
     ''' </summary>
     Private Sub liblink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles liblink.LinkClicked
-        Dim MyHtmlMessage As New ProcessStartInfo(e.Link.LinkData.ToString)
-        Process.Start(MyHtmlMessage)
+        Process.Start(e.Link.LinkData.ToString)
     End Sub
 End Class
