@@ -91,8 +91,8 @@ Public Class Form5
         ptHdcSrc = gfxScreenshot.GetHdc
         ptHdcDest = gfxBmp.GetHdc
 
-        ' &HCC0020 is SRCCOPY, a plain pixel copy of the client area.
-        BitBlt(ptHdcDest, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, ptHdcSrc, 0, 0, &HCC0020)
+        ' A plain pixel copy of the client area.
+        BitBlt(ptHdcDest, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, ptHdcSrc, 0, 0, CopyPixelOperation.SourceCopy)
 
         ' Both device contexts must be released before either Graphics object is used again.
         gfxScreenshot.ReleaseHdc(ptHdcSrc)
