@@ -24,13 +24,13 @@ Partial Class FormLink
     Private Sub InitializeComponent()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.liblink = New System.Windows.Forms.LinkLabel
+        Me.LinkLabelWebsite = New System.Windows.Forms.LinkLabel
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.liblink)
+        Me.GroupBox1.Controls.Add(Me.LinkLabelWebsite)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Location = New System.Drawing.Point(46, 36)
         Me.GroupBox1.Name = "GroupBox1"
@@ -47,15 +47,15 @@ Partial Class FormLink
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Money Quiz"
         '
-        'liblink
+        'LinkLabelWebsite
         '
-        Me.liblink.AutoSize = True
-        Me.liblink.Location = New System.Drawing.Point(47, 58)
-        Me.liblink.Name = "liblink"
-        Me.liblink.Size = New System.Drawing.Size(110, 13)
-        Me.liblink.TabIndex = 1
-        Me.liblink.TabStop = True
-        Me.liblink.Text = "www.finance-trainer.example"
+        Me.LinkLabelWebsite.AutoSize = True
+        Me.LinkLabelWebsite.Location = New System.Drawing.Point(47, 58)
+        Me.LinkLabelWebsite.Name = "LinkLabelWebsite"
+        Me.LinkLabelWebsite.Size = New System.Drawing.Size(110, 13)
+        Me.LinkLabelWebsite.TabIndex = 1
+        Me.LinkLabelWebsite.TabStop = True
+        Me.LinkLabelWebsite.Text = "www.finance-trainer.example"
         '
         'FormLink
         '
@@ -71,6 +71,6 @@ Partial Class FormLink
 
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents liblink As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabelWebsite As System.Windows.Forms.LinkLabel
     Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

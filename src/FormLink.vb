@@ -11,10 +11,10 @@ Public Class FormLink
         End With
 
         ' Remove default link.
-        liblink.Links.Remove(liblink.Links(0))
+        LinkLabelWebsite.Links.Remove(LinkLabelWebsite.Links(0))
 
         ' Create required link.
-        liblink.Links.Add(0, liblink.Text.Length, "http://www.finance-trainer.example")
+        LinkLabelWebsite.Links.Add(0, LinkLabelWebsite.Text.Length, "http://www.finance-trainer.example")
 
     End Sub
 
@@ -22,7 +22,7 @@ Public Class FormLink
     ''' LinkData is the URL set in Load, after the default whole-text link was removed, so only one
     ''' link exists.
     ''' </summary>
-    Private Sub liblink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles liblink.LinkClicked
+    Private Sub LinkLabelWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWebsite.LinkClicked
         Process.Start(e.Link.LinkData.ToString)
     End Sub
 End Class

@@ -36,9 +36,9 @@ Public Class MainScreenTests
         Dim about = Forms.FormLink
 
         Assert.True(about.Visible)
-        Dim link = Assert.Single(about.liblink.Links.Cast(Of LinkLabel.Link)())
+        Dim link = Assert.Single(about.LinkLabelWebsite.Links.Cast(Of LinkLabel.Link)())
         Assert.Equal(0, link.Start)
-        Assert.Equal(about.liblink.Text.Length, link.Length)
+        Assert.Equal(about.LinkLabelWebsite.Text.Length, link.Length)
         Assert.Equal("http://www.finance-trainer.example", link.LinkData)
     End Sub
 End Class
