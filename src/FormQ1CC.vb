@@ -105,7 +105,6 @@ Public Class FormQ1CC
                 Label22.Visible = True
                 Label23.Visible = True
                 Label24.Visible = True
-                Label21.Visible = True
 
                 'SET TEXT OF LABELS CONTAINING USER'S ANSWERS TO ACTUAL USER'S ANSWERS
                 Label8.Text = cc(0, 7)
@@ -203,7 +202,6 @@ Public Class FormQ1CC
                 Label22.Visible = True
                 Label23.Visible = True
                 Label24.Visible = True
-                Label21.Visible = True
 
                 Label8.Text = cc(0, 7)
                 Label10.Text = cc(1, 7)
@@ -295,7 +293,6 @@ Public Class FormQ1CC
                 Label22.Visible = True
                 Label23.Visible = True
                 Label24.Visible = True
-                Label21.Visible = True
 
                 Label8.Text = cc(0, 7)
                 Label10.Text = cc(1, 7)
@@ -386,7 +383,6 @@ Public Class FormQ1CC
                 Label22.Visible = True
                 Label23.Visible = True
                 Label24.Visible = True
-                Label21.Visible = True
 
                 Label8.Text = cc(0, 7)
                 Label10.Text = cc(1, 7)
@@ -477,7 +473,6 @@ Public Class FormQ1CC
                 Label22.Visible = True
                 Label23.Visible = True
                 Label24.Visible = True
-                Label21.Visible = True
 
                 Label8.Text = cc(0, 7)
                 Label10.Text = cc(1, 7)
@@ -687,7 +682,6 @@ Public Class FormQ1CC
         Label22.Visible = False
         Label23.Visible = False
         Label24.Visible = False
-        Label21.Visible = False
 
         ' The summary labels are refilled from column 7, which still holds the last run's answers.
         Label8.Text = cc(0, 7)
